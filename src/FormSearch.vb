@@ -1,0 +1,73 @@
+Public Class FormSearch
+    Private Sub FormSearch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.InventoryTableAdapter.Fill(Me.LorriVikDataSet.Inventory)
+    End Sub
+    ''' <summary>
+    ''' Clicking a search box empties the other three. This keeps their later TextChanged events
+    ''' from overwriting this box's filter.
+    ''' </summary>
+    Private Sub TextBoxSearchID_Click(sender As Object, e As EventArgs) Handles TextBoxSearchID.Click
+        TextBoxSearchItems.Text = ""
+        TextBoxSearchKeyword.Text = ""
+        TextBoxSearchCategory.Text = ""
+    End Sub
+    Private Sub TextBoxID_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchID.DoubleClick
+        TextBoxSearchID.Text = ""
+    End Sub
+    Private Sub TextBoxSearchKeyword_Click(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.Click
+        TextBoxSearchID.Text = ""
+        TextBoxSearchItems.Text = ""
+        TextBoxSearchCategory.Text = ""
+    End Sub
+    Private Sub TextBoxKeyword_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.DoubleClick
+        TextBoxSearchKeyword.Text = ""
+    End Sub
+    Private Sub TextBoxSearchCategory_Click(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.Click
+        TextBoxSearchID.Text = ""
+        TextBoxSearchKeyword.Text = ""
+        TextBoxSearchItems.Text = ""
+    End Sub
+    Private Sub TextBoxCategory_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.DoubleClick
+        TextBoxSearchCategory.Text = ""
+    End Sub
+    Private Sub TextBoxSearchItems_Click(sender As Object, e As EventArgs) Handles TextBoxSearchItems.Click
+        TextBoxSearchID.Text = ""
+        TextBoxSearchKeyword.Text = ""
+        TextBoxSearchCategory.Text = ""
+    End Sub
+    Private Sub TextBoxItems_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchItems.DoubleClick
+        TextBoxSearchItems.Text = ""
+    End Sub
+    Private Sub ButtonPrintForm_Click(sender As Object, e As EventArgs) Handles ButtonPrintForm.Click
+        ' Prints the form as it is shown, which is the current record in the bound boxes. It goes
+        ' straight to the printer.
+        PrintFormSearch.Print()
+    End Sub
+    Private Sub ButtonReturn_Click(sender As Object, e As EventArgs) Handles ButtonReturn.Click
+        ' Shows the inventory form before this one closes.
+        FormInventory.Show()
+        Me.Close()
+    End Sub
+    Private Sub TextBoxItems_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchItems.TextChanged
+        ' Each search box replaces the whole Filter, so only the box edited last narrows the list.
+        ' Doubling single quotes keeps a typed quote from ending the string literal in the filter
+        ' expression. The pattern '%text%' matches anywhere in the value, so "bol" matches "Bolt".
+        Me.InventoryBindingSource.Filter = "Items like '%" & Replace(TextBoxSearchItems.Text, "'", "''") & "%'"
+    End Sub
+    Private Sub TextBoxID_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchID.TextChanged
+        Me.InventoryBindingSource.Filter = "ID like '%" & Replace(TextBoxSearchID.Text, "'", "''") & "%'"
+    End Sub
+    Private Sub TextBoxKeyword_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.TextChanged
+        Me.InventoryBindingSource.Filter = "Keyword like '%" & Replace(TextBoxSearchKeyword.Text, "'", "''") & "%'"
+    End Sub
+    Private Sub TextBoxCategory_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.TextChanged
+        Me.InventoryBindingSource.Filter = "Category like '%" & Replace(TextBoxSearchCategory.Text, "'", "''") & "%'"
+    End Sub
+    Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
+        AboutBox.Show()
+    End Sub
+
+    Private Sub Label15_Click(sender As Object, e As EventArgs) Handles Label15.Click
+        FormHelp.Show()
+    End Sub
+End Class
