@@ -1,0 +1,28 @@
+' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, which can't be had here.
+' It has only the members FormSearch uses. Print captures the form as it is shown; the printer
+' is a device that isn't here, so with PrintToPrinter the page goes to a PNG file named after
+' DocumentName in the folder the program runs in.
+
+Namespace Microsoft.VisualBasic.PowerPacks.Printing
+
+    Public Class PrintForm
+        Inherits Component
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Property DocumentName As String = "document"
+        Public Property Form As Form
+        Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
+        Public Property PrinterSettings As PrinterSettings
+        Public Property PrintFileName As String
+
+        Public Sub Print()
+            Using page As New Bitmap(Form.Width, Form.Height)
+                Form.DrawToBitmap(page, New Rectangle(0, 0, page.Width, page.Height))
+                page.Save(IO.Path.Combine(Environment.CurrentDirectory, DocumentName & ".png"), Imaging.ImageFormat.Png)
+            End Using
+        End Sub
+    End Class
+End Namespace
