@@ -57,6 +57,7 @@ Partial Class FormAccount
         '
         'DataGridViewAccount
         '
+        Me.DataGridViewAccount.AllowUserToAddRows = False
         Me.DataGridViewAccount.AutoGenerateColumns = False
         Me.DataGridViewAccount.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewAccount.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.UsernameDataGridViewTextBoxColumn, Me.PasswordDataGridViewTextBoxColumn})

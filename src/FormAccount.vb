@@ -51,6 +51,7 @@ Public Class FormAccount
         If input = password Then
             Me.Height = 320
             Me.AccountBindingSource.AddNew()
+            Me.AccountBindingSource.MoveLast()
         ElseIf input <> password Then
             MsgBox("Input password is not correct!")
         End If
@@ -86,8 +87,6 @@ Public Class FormAccount
         MsgBox(Message)
         Me.TextBoxSignInUser_name.Text = ""
         Me.TextBoxSignInPassword.Text = ""
-        Me.TextBoxPassword.Text = ""
-        Me.TextBoxUser_name.Text = ""
     End Sub
 
     Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click

@@ -191,7 +191,7 @@ Partial Class FormInventory
         'InventoryBindingSource1
         '
         Me.InventoryBindingSource1.DataMember = "Inventory"
-        Me.InventoryBindingSource1.DataSource = Me.InventoryBindingSource
+        Me.InventoryBindingSource1.DataSource = Me.LorriVikDataSet
         '
         'InventoryBindingSource
         '
@@ -583,7 +583,7 @@ Partial Class FormInventory
         'CompanyBindingSource
         '
         Me.CompanyBindingSource.DataMember = "Company"
-        Me.CompanyBindingSource.DataSource = Me.InventoryBindingSource
+        Me.CompanyBindingSource.DataSource = Me.LorriVikDataSet
         '
         'LabelCompany
         '

@@ -1,0 +1,153 @@
+Public Class AccountTests
+    Private ReadOnly Property Form As LorriVik.FormAccount
+        Get
+            Return LorriVik.My.MyProject.Forms.FormAccount
+        End Get
+    End Property
+
+    Public Sub New()
+        Ui.Fresh()
+    End Sub
+
+    Private Sub AddAccount(name As String, password As String)
+        Ui.Query("INSERT INTO Account (User_name, Password) VALUES ('" & name & "', '" & password & "')")
+    End Sub
+
+    Private Sub Save(name As String, password As String)
+        Ui.Type(Form.TextBoxUser_name, name)
+        Ui.Type(Form.TextBoxPassword, password)
+        Ui.Click(Form.ButtonSave)
+    End Sub
+
+    Private Sub SignIn(name As String, password As String)
+        Ui.Type(Form.TextBoxSignInUser_name, name)
+        Ui.Type(Form.TextBoxSignInPassword, password)
+        Ui.Click(Form.ButtonSignIn)
+    End Sub
+
+    <Fact>
+    Public Sub CreateAccountIsShownOnlyWhileThereIsNoAccount()
+        Dim shownWithNone, shownWithOne As Boolean
+        Ui.Run(Sub()
+                   Form.Show()
+                   shownWithNone = Form.ButtonCreateAccount.Visible
+                   Form.Close()
+               End Sub)
+        AddAccount("ann", "pw")
+        Ui.Run(Sub()
+                   Form.Show()
+                   shownWithOne = Form.ButtonCreateAccount.Visible
+               End Sub)
+        Assert.True(shownWithNone)
+        Assert.False(shownWithOne)
+    End Sub
+
+    <Fact>
+    Public Sub FirstAccountIsSavedAndCanSignIn()
+        Dim height As Integer
+        Ui.Run(Sub()
+                   Form.Show()
+                   Ui.Click(Form.ButtonCreateAccount)
+                   height = Form.Height
+                   Save("ann", "secret")
+               End Sub)
+        Assert.Equal(320, height)
+        Assert.Equal({"ann|secret"}, Ui.Query("SELECT User_name, Password FROM Account"))
+        Dim inventoryShown As Boolean
+        Ui.Run(Sub()
+                   SignIn("ann", "secret")
+                   inventoryShown = LorriVik.My.MyProject.Forms.FormInventory.Visible
+               End Sub)
+        Assert.True(inventoryShown)
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAnEmptyOrExistingName()
+        AddAccount("ann", "pw")
+        Ui.Run(Sub()
+                   Form.Show()
+                   SignIn("ann", "pw")
+                   Ui.InputAnswer = "pw"
+                   Ui.Click(Form.ButtonCreateAccount)
+                   Save("", "x")
+               End Sub)
+        Assert.Equal({"User name should not be empty."}, Ui.Messages)
+        Ui.Fresh()
+        AddAccount("ann", "pw")
+        AddAccount("bob", "pw2")
+        Ui.Run(Sub()
+                   Form.Show()
+                   SignIn("ann", "pw")
+                   Ui.InputAnswer = "pw"
+                   Ui.Click(Form.ButtonCreateAccount)
+                   Save("ann", "other")
+               End Sub)
+        Assert.Equal({"User already exists."}, Ui.Messages)
+        Assert.Equal({"ann", "bob"}, Ui.Query("SELECT User_name FROM Account ORDER BY ID"))
+    End Sub
+
+    <Fact>
+    Public Sub SignInOpensInventoryAndEmptiesTheBoxes()
+        AddAccount("ann", "pw")
+        AddAccount("bob", "pw2")
+        Dim inventoryShown As Boolean
+        Dim boxes As String = Nothing
+        Ui.Run(Sub()
+                   Form.Show()
+                   SignIn("bob", "pw2")
+                   inventoryShown = LorriVik.My.MyProject.Forms.FormInventory.Visible
+                   boxes = Form.TextBoxSignInUser_name.Text & Form.TextBoxSignInPassword.Text
+               End Sub)
+        Assert.True(inventoryShown)
+        Assert.Equal("", boxes)
+        Assert.Empty(Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub SignInRefusesAnEmptyNameAndAWrongPassword()
+        AddAccount("ann", "pw")
+        Ui.Run(Sub()
+                   Form.Show()
+                   SignIn("", "pw")
+                   SignIn("ann", "wrong")
+                   SignIn("nobody", "pw")
+               End Sub)
+        Assert.Equal({"User name cannot be empty!", "User not found or password not match!", "User not found or password not match!"}, Ui.Messages)
+        Assert.False(LorriVik.My.MyProject.Forms.FormInventory.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub FailedSignInLeavesTheAccountAsStored()
+        AddAccount("ann", "pw")
+        Dim inventoryShown As Boolean
+        Ui.Run(Sub()
+                   Form.Show()
+                   SignIn("ann", "wrong")
+                   SignIn("ann", "pw")
+                   inventoryShown = LorriVik.My.MyProject.Forms.FormInventory.Visible
+               End Sub)
+        Assert.Equal({"User not found or password not match!"}, Ui.Messages)
+        Assert.True(inventoryShown)
+    End Sub
+
+    <Fact>
+    Public Sub AnotherAccountNeedsTheSignedInPassword()
+        AddAccount("ann", "pw")
+        Dim heightAfterWrong, heightAfterRight As Integer
+        Ui.Run(Sub()
+                   Form.Show()
+                   SignIn("ann", "pw")
+                   Ui.InputAnswer = "nope"
+                   Ui.Click(Form.ButtonCreateAccount)
+                   heightAfterWrong = Form.Height
+                   Ui.InputAnswer = "pw"
+                   Ui.Click(Form.ButtonCreateAccount)
+                   heightAfterRight = Form.Height
+                   Save("bob", "pw2")
+               End Sub)
+        Assert.Equal({"Input password is not correct!"}, Ui.Messages)
+        Assert.Equal(200, heightAfterWrong)
+        Assert.Equal(320, heightAfterRight)
+        Assert.Equal({"ann|pw", "bob|pw2"}, Ui.Query("SELECT User_name, Password FROM Account ORDER BY ID"))
+    End Sub
+End Class
