@@ -99,6 +99,7 @@ Partial Class FormInventory
         '
         'DataGridViewInventory
         '
+        Me.DataGridViewInventory.AllowUserToAddRows = False
         Me.DataGridViewInventory.AutoGenerateColumns = False
         Me.DataGridViewInventory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewInventory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.ItemsDataGridViewTextBoxColumn, Me.CategoryDataGridViewTextBoxColumn, Me.KeywordDataGridViewTextBoxColumn, Me.AmountDataGridViewTextBoxColumn, Me.GradeDataGridViewTextBoxColumn, Me.DateinDataGridViewTextBoxColumn, Me.StorageDataGridViewTextBoxColumn, Me.StatusDataGridViewTextBoxColumn, Me.PriceDataGridViewTextBoxColumn, Me.ManufacturerDataGridViewTextBoxColumn, Me.WebsiteDataGridViewTextBoxColumn, Me.NoteDataGridViewTextBoxColumn})
@@ -558,6 +559,7 @@ Partial Class FormInventory
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn1, Me.CompanyDataGridViewTextBoxColumn})

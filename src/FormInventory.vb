@@ -27,6 +27,7 @@ Public Class FormInventory
     Private Sub ButtonAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddNewItem.Click
         ' The new row exists only in the dataset until Save runs Update.
         Me.InventoryBindingSource1.AddNew()
+        Me.InventoryBindingSource1.MoveLast()
     End Sub
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
@@ -82,6 +83,7 @@ Public Class FormInventory
         Me.Validate()
         Me.CompanyBindingSource.EndEdit()
         Me.CompanyTableAdapter1.Update(Me.LorriVikDataSet.Company)
+        Me.CompanyBindingSource.ResetBindings(False)
         TextBoxCompanyName.Visible = False
         ButtonOK.Visible = False
         LabelCompany.Visible = True
@@ -116,7 +118,7 @@ Public Class FormInventory
         Dim Date_ = Date.Now.ToString("yyyyMMdd")
         ' The file name carries only the day, so every backup taken on the same day targets the
         ' same desktop file.
-        FileCopy("C:\WelriDex\DataBase\LorriVik\LorriVik.accdb", str & "\LorriVik" & Date_ & ".accdb")
+        FileCopy(IO.Path.Combine(My.Application.Info.DirectoryPath, My.Settings.DataBaseFile), str & "\LorriVik" & Date_ & ".accdb")
 
         MsgBox("Your inventory has been copied to desktop.")
     End Sub

@@ -69,6 +69,13 @@ Friend Module Ui
         Application.DoEvents()
     End Sub
 
+    ' Raises a control's Click or DoubleClick as a mouse click on it does.
+    Friend Sub Raise(control As Control, handler As String)
+        control.Focus()
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     ' Types into the box as a user does.
     Friend Sub Type(box As TextBox, text As String)
         box.FindForm().Activate()
