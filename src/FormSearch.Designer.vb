@@ -107,6 +107,7 @@ Partial Class FormSearch
         '
         'DataGridViewInventory
         '
+        Me.DataGridViewInventory.AllowUserToAddRows = False
         Me.DataGridViewInventory.AutoGenerateColumns = False
         Me.DataGridViewInventory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewInventory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn1, Me.ItemsDataGridViewTextBoxColumn1, Me.CategoryDataGridViewTextBoxColumn1, Me.KeywordDataGridViewTextBoxColumn1, Me.AmountDataGridViewTextBoxColumn1, Me.GradeDataGridViewTextBoxColumn1, Me.DateinDataGridViewTextBoxColumn1, Me.StorageDataGridViewTextBoxColumn1, Me.StatusDataGridViewTextBoxColumn1, Me.PriceDataGridViewTextBoxColumn1, Me.ManufacturerDataGridViewTextBoxColumn1, Me.WebsiteDataGridViewTextBoxColumn1, Me.NoteDataGridViewTextBoxColumn1})

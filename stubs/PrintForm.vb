@@ -19,8 +19,8 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintFileName As String
 
         Public Sub Print()
-            Using page As New Bitmap(Form.Width, Form.Height)
-                Form.DrawToBitmap(page, New Rectangle(0, 0, page.Width, page.Height))
+            Using page As New Bitmap(Form.Width, Form.Height), canvas As Graphics = Graphics.FromImage(page)
+                canvas.CopyFromScreen(Form.Bounds.Location, Point.Empty, Form.Size)
                 page.Save(IO.Path.Combine(Environment.CurrentDirectory, DocumentName & ".png"), Imaging.ImageFormat.Png)
             End Using
         End Sub

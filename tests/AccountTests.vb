@@ -10,7 +10,7 @@ Public Class AccountTests
     End Sub
 
     Private Sub AddAccount(name As String, password As String)
-        Ui.Query("INSERT INTO Account (User_name, Password) VALUES ('" & name & "', '" & password & "')")
+        Ui.Query("INSERT INTO Account (User_name, Password) VALUES (@p0, @p1)", name, password)
     End Sub
 
     Private Sub Save(name As String, password As String)

@@ -10,7 +10,7 @@ Public Class InventoryTests
     End Sub
 
     Friend Shared Sub AddItem(id As String, item As String, Optional category As String = "")
-        Ui.Query("INSERT INTO Inventory (ID, Items, Category, Keyword) VALUES ('" & id & "', '" & item & "', '" & category & "', 'k" & id & "')")
+        Ui.Query("INSERT INTO Inventory (ID, Items, Category, Keyword) VALUES (@p0, @p1, @p2, @p3)", id, item, category, "k" & id)
     End Sub
 
     <Fact>
@@ -112,7 +112,7 @@ Public Class InventoryTests
 
     <Fact>
     Public Sub CompanyNameIsEnteredOnce()
-        Dim before, after As String
+        Dim before As String = Nothing, after As String = Nothing
         Dim editorShown, editorAfter As Boolean
         Ui.Run(Sub()
                    Form.Show()

@@ -83,12 +83,17 @@ Friend Module Ui
         box.Text = text
     End Sub
 
-    ' Runs a query on the test's copy of the database.
-    Friend Function Query(sql As String) As List(Of String)
+    ' Runs a query on the test's copy of the database; each row comes as its values joined by |.
+    ' The values take the places @p0, @p1 and so on.
+    Friend Function Query(sql As String, ParamArray values As Object()) As List(Of String)
         Dim result As New List(Of String)
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & LorriVik.My.MySettings.Default.DataBaseFile)
             connection.Open()
-            Using reader = New Mono.Data.Sqlite.SqliteCommand(sql, connection).ExecuteReader()
+            Dim command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Using reader = command.ExecuteReader()
                 While reader.Read()
                     result.Add(String.Join("|", Enumerable.Range(0, reader.FieldCount).Select(Function(i) Convert.ToString(reader.GetValue(i)))))
                 End While
