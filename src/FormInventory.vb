@@ -41,6 +41,7 @@ Public Class FormInventory
             Me.Validate()
             Me.InventoryBindingSource1.EndEdit()
             Me.InventoryTableAdapter.Update(Me.LorriVikDataSet.Inventory)
+            Me.InventoryBindingSource1.ResetBindings(False)
         End If
     End Sub
 

@@ -150,4 +150,32 @@ Public Class AccountTests
         Assert.Equal(320, heightAfterRight)
         Assert.Equal({"ann|pw", "bob|pw2"}, Ui.Query("SELECT User_name, Password FROM Account ORDER BY ID"))
     End Sub
+
+    <Fact>
+    Public Sub EndEndsTheProgram()
+        ' Where End stands on the screen, as this machine's fonts lay the form out.
+        Dim endButton As Point
+        Ui.Run(Sub()
+                   Form.Show()
+                   endButton = Form.ButtonEnd.Bounds.Location + New Size(Form.ButtonEnd.Width \ 2, Form.ButtonEnd.Height \ 2)
+                   Form.Close()
+               End Sub)
+        Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LorriVik.exe") & """") With {.UseShellExecute = False}
+        Using program As Process = Process.Start(start)
+            Dim window As String = Xdotool("search --sync --name ""^WelriDex Inventory $""").Trim()
+            Xdotool("mousemove --window " & window & " " & endButton.X & " " & endButton.Y & " click 1")
+            Dim ended As Boolean = program.WaitForExit(20000)
+            If Not ended Then program.Kill()
+            Assert.True(ended)
+        End Using
+    End Sub
+
+    Private Shared Function Xdotool(arguments As String) As String
+        Dim start As New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using tool As Process = Process.Start(start)
+            Dim output As String = tool.StandardOutput.ReadToEnd()
+            tool.WaitForExit()
+            Return output
+        End Using
+    End Function
 End Class

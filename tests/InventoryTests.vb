@@ -57,10 +57,13 @@ Public Class InventoryTests
     <Fact>
     Public Sub AddsAnItemAfterTheStoredOnes()
         AddItem("1", "Bolt")
+        Dim rows As Integer
         Ui.Run(Sub()
                    Form.Show()
                    AddNew("Nut")
+                   rows = Form.DataGridViewInventory.Rows.Count
                End Sub)
+        Assert.Equal(2, rows)
         Assert.Equal({"1|Bolt", "Nut"}, Ui.Query("SELECT ID, Items FROM Inventory ORDER BY ID").Select(Function(r) If(r.StartsWith("1|"), r, r.Split("|"c)(1))))
     End Sub
 
@@ -96,7 +99,7 @@ Public Class InventoryTests
     Public Sub DeleteRemovesTheItemAtTheNextSave()
         AddItem("1", "Bolt")
         AddItem("2", "Nut")
-        Dim rowsAfterDelete As Integer
+        Dim rowsAfterDelete, gridRows As Integer
         Dim storedBeforeSave As List(Of String) = Nothing
         Ui.Run(Sub()
                    Form.Show()
@@ -104,8 +107,10 @@ Public Class InventoryTests
                    rowsAfterDelete = Form.InventoryBindingSource1.Count
                    storedBeforeSave = Ui.Query("SELECT ID FROM Inventory ORDER BY ID")
                    Ui.Click(Form.ButtonSave)
+                   gridRows = Form.DataGridViewInventory.Rows.Count
                End Sub)
         Assert.Equal(1, rowsAfterDelete)
+        Assert.Equal(1, gridRows)
         Assert.Equal({"1", "2"}, storedBeforeSave)
         Assert.Equal({"2"}, Ui.Query("SELECT ID FROM Inventory"))
     End Sub

@@ -64,7 +64,7 @@ Public Class SearchTests
                    OpenSearch()
                    Form.BindingNavigatorMoveNextItem.PerformClick()
                    Ui.Click(Form.ButtonPrintForm)
-                   size = Form.Size
+                   size = Form.ClientSize
                End Sub)
         Using printed As New Bitmap(page)
             Assert.Equal(size, printed.Size)
