@@ -7,10 +7,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Option Strict On
-Option Explicit On
-
-
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>

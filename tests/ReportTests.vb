@@ -25,8 +25,8 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub ADataSourceUnderAnotherNameShowsTheError()
-        Dim message As String = Nothing
+    Public Sub AMissingDataSourceOrDefinitionShowsTheError()
+        Dim message As String = Nothing, missing As String = Nothing
         Dim gridShown As Boolean
         Ui.Run(Sub()
                    Dim viewer = OpenReport().ReportViewer1
@@ -34,8 +34,12 @@ Public Class ReportTests
                    viewer.RefreshReport()
                    message = viewer.Controls.OfType(Of Label)().Single(Function(l) l.Visible).Text
                    gridShown = viewer.Controls.OfType(Of DataGridView)().Single().Visible
+                   viewer.LocalReport.ReportEmbeddedResource = "LorriVik.Missing.rdlc"
+                   viewer.RefreshReport()
+                   missing = viewer.Controls.OfType(Of Label)().Single(Function(l) l.Visible).Text
                End Sub)
         Assert.Contains("'ReportDataSet'", message)
         Assert.False(gridShown)
+        Assert.Contains("'LorriVik.Missing.rdlc'", missing)
     End Sub
 End Class
