@@ -22,6 +22,8 @@ Public Class FormAccount
         Dim text As String = Me.TextBoxUser_name.Text
         Me.AccountBindingSource.MoveFirst()
         If text = "" Or text = " " Then
+            Me.AccountBindingSource.CancelEdit()
+            Me.LorriVikDataSet.Account.RejectChanges()
             MsgBox("User name should not be empty.")
         Else
 
@@ -29,6 +31,7 @@ Public Class FormAccount
                 If Me.TextBoxUser_name.Text = text Then
                     Dim Message As String
                     Message = "User already exists."
+                    Me.LorriVikDataSet.Account.RejectChanges()
                     MsgBox(Message)
                     Exit Sub
                 End If
@@ -37,6 +40,9 @@ Public Class FormAccount
             Me.AccountBindingSource.MoveFirst()
             Me.Validate()
             Me.AccountBindingSource.EndEdit()
+            For Each row As DataRow In Me.LorriVikDataSet.Account.Select("", "", DataViewRowState.Added)
+                row("Password") = PasswordHash.Hash(row("Password").ToString())
+            Next
             Me.AccountTableAdapter.Update(Me.LorriVikDataSet.Account)
         End If
     End Sub
@@ -48,11 +54,11 @@ Public Class FormAccount
             Exit Sub
         End If
         Dim input As String = InputBox("Type in your password in the box:", "", "", 100, 100)
-        If input = password Then
+        If PasswordHash.Matches(input, password) Then
             Me.Height = 320
             Me.AccountBindingSource.AddNew()
             Me.AccountBindingSource.MoveLast()
-        ElseIf input <> password Then
+        Else
             MsgBox("Input password is not correct!")
         End If
     End Sub
@@ -71,8 +77,8 @@ Public Class FormAccount
         Dim i As Integer
 
         For i = 1 To count
-            If Me.TextBoxUser_name.Text = Me.TextBoxSignInUser_name.Text And Me.TextBoxPassword.Text = Me.TextBoxSignInPassword.Text Then
-                FormAccount.password = Me.TextBoxSignInPassword.Text
+            If Me.TextBoxUser_name.Text = Me.TextBoxSignInUser_name.Text AndAlso PasswordHash.Matches(Me.TextBoxSignInPassword.Text, Me.TextBoxPassword.Text) Then
+                FormAccount.password = Me.TextBoxPassword.Text
                 FormInventory.Show()
                 Me.TextBoxSignInUser_name.Text = ""
                 Me.TextBoxSignInPassword.Text = ""

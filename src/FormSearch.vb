@@ -50,18 +50,19 @@ Public Class FormSearch
     End Sub
     Private Sub TextBoxItems_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchItems.TextChanged
         ' Each search box replaces the whole Filter, so only the box edited last narrows the list.
-        ' Doubling single quotes keeps a typed quote from ending the string literal in the filter
-        ' expression. The pattern '%text%' matches anywhere in the value, so "bol" matches "Bolt".
-        Me.InventoryBindingSource.Filter = "Items like '%" & Replace(TextBoxSearchItems.Text, "'", "''") & "%'"
+        ' Brackets around [, ], * and % make the LIKE pattern match them as typed, and doubling single
+        ' quotes keeps a typed quote from ending the string literal in the filter expression.
+        ' The pattern '%text%' matches anywhere in the value, so "bol" matches "Bolt".
+        Me.InventoryBindingSource.Filter = "Items like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchItems.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
     Private Sub TextBoxID_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchID.TextChanged
-        Me.InventoryBindingSource.Filter = "ID like '%" & Replace(TextBoxSearchID.Text, "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "ID like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchID.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
     Private Sub TextBoxKeyword_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.TextChanged
-        Me.InventoryBindingSource.Filter = "Keyword like '%" & Replace(TextBoxSearchKeyword.Text, "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "Keyword like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchKeyword.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
     Private Sub TextBoxCategory_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.TextChanged
-        Me.InventoryBindingSource.Filter = "Category like '%" & Replace(TextBoxSearchCategory.Text, "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "Category like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchCategory.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
     Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
         AboutBox.Show()

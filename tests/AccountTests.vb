@@ -52,39 +52,56 @@ Public Class AccountTests
                    Save("ann", "secret")
                End Sub)
         Assert.Equal(320, height)
-        Assert.Equal({"ann|secret"}, Ui.Query("SELECT User_name, Password FROM Account"))
+        Dim stored As List(Of String) = Ui.Query("SELECT User_name, Password FROM Account")
+        Assert.Single(stored)
+        Assert.StartsWith("ann|PBKDF2$", stored(0))
+        Assert.DoesNotContain("secret", stored(0))
         Dim inventoryShown As Boolean
         Ui.Run(Sub()
+                   SignIn("ann", "Secret")
                    SignIn("ann", "secret")
                    inventoryShown = LorriVik.My.MyProject.Forms.FormInventory.Visible
                End Sub)
+        Assert.Equal({"User not found or password not match!"}, Ui.Messages)
         Assert.True(inventoryShown)
     End Sub
 
+    ' A refused account is dropped: the next account saved goes in alone.
     <Fact>
     Public Sub SaveRefusesAnEmptyOrExistingName()
-        AddAccount("ann", "pw")
         Ui.Run(Sub()
                    Form.Show()
-                   SignIn("ann", "pw")
-                   Ui.InputAnswer = "pw"
                    Ui.Click(Form.ButtonCreateAccount)
                    Save("", "x")
+                   Ui.Click(Form.ButtonCreateAccount)
+                   Save("ann", "pw")
                End Sub)
+        Assert.Equal({"User name should not be empty."}, Ui.Messages)
+        Assert.Equal({"ann"}, Ui.Query("SELECT User_name FROM Account"))
+        Ui.Fresh()
+        AddAccount("ann", "pw")
+        Assert.Equal({"ann", "carl"}, SavedAfterRefusing(""))
         Assert.Equal({"User name should not be empty."}, Ui.Messages)
         Ui.Fresh()
         AddAccount("ann", "pw")
         AddAccount("bob", "pw2")
+        Assert.Equal({"ann", "bob", "carl"}, SavedAfterRefusing("ann"))
+        Assert.Equal({"User already exists."}, Ui.Messages)
+    End Sub
+
+    ' Signs in as ann, has an account named so refused, then saves carl's; gives the stored names.
+    Private Function SavedAfterRefusing(name As String) As List(Of String)
         Ui.Run(Sub()
                    Form.Show()
                    SignIn("ann", "pw")
                    Ui.InputAnswer = "pw"
                    Ui.Click(Form.ButtonCreateAccount)
-                   Save("ann", "other")
+                   Save(name, "x")
+                   Ui.Click(Form.ButtonCreateAccount)
+                   Save("carl", "pw3")
                End Sub)
-        Assert.Equal({"User already exists."}, Ui.Messages)
-        Assert.Equal({"ann", "bob"}, Ui.Query("SELECT User_name FROM Account ORDER BY ID"))
-    End Sub
+        Return Ui.Query("SELECT User_name FROM Account ORDER BY ID")
+    End Function
 
     <Fact>
     Public Sub SignInOpensInventoryAndEmptiesTheBoxes()
@@ -130,10 +147,12 @@ Public Class AccountTests
         Assert.True(inventoryShown)
     End Sub
 
+    ' ann's password stands as an earlier version stored it, as typed; bob's is saved hashed.
     <Fact>
     Public Sub AnotherAccountNeedsTheSignedInPassword()
         AddAccount("ann", "pw")
-        Dim heightAfterWrong, heightAfterRight As Integer
+        Dim heightAfterWrong, heightAfterRight, heightAsBob As Integer
+        Dim kept As String = Nothing
         Ui.Run(Sub()
                    Form.Show()
                    SignIn("ann", "pw")
@@ -144,11 +163,21 @@ Public Class AccountTests
                    Ui.Click(Form.ButtonCreateAccount)
                    heightAfterRight = Form.Height
                    Save("bob", "pw2")
+                   SignIn("bob", "pw2")
+                   kept = LorriVik.FormAccount.password
+                   Ui.InputAnswer = "pw2"
+                   Ui.Click(Form.ButtonCreateAccount)
+                   heightAsBob = Form.Height
+                   Save("carl", "pw3")
                End Sub)
         Assert.Equal({"Input password is not correct!"}, Ui.Messages)
         Assert.Equal(200, heightAfterWrong)
         Assert.Equal(320, heightAfterRight)
-        Assert.Equal({"ann|pw", "bob|pw2"}, Ui.Query("SELECT User_name, Password FROM Account ORDER BY ID"))
+        Assert.Equal(320, heightAsBob)
+        Assert.StartsWith("PBKDF2$", kept)
+        Dim stored As List(Of String) = Ui.Query("SELECT User_name, Password FROM Account ORDER BY ID")
+        Assert.Equal({"ann|pw", "bob|" & kept}, stored.Take(2))
+        Assert.StartsWith("carl|PBKDF2$", stored(2))
     End Sub
 
     <Fact>

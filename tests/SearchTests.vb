@@ -44,15 +44,22 @@ Public Class SearchTests
         Assert.Equal({"Bolt|Bolt|of 1", "Nut|", "O'Neil rope", "Bolt,Nut|", "Bolt,Nut,O'Neil rope|"}, seen)
     End Sub
 
+    ' A quote, bracket, percent sign or asterisk is searched for as typed.
     <Fact>
-    Public Sub AQuoteInTheSearchTextFindsTheItem()
-        Dim listedItems As String = Nothing
+    Public Sub QuotesBracketsAndWildcardsInTheSearchTextFindTheItem()
+        Dim seen As New List(Of String)
+        InventoryTests.AddItem("20260101000004", "Tape 50% [wide]", "Tape*")
         Ui.Run(Sub()
                    OpenSearch()
-                   Ui.Type(Form.TextBoxSearchItems, "O'N")
-                   listedItems = Listed()
+                   For Each text As String In {"O'N", "[w", "e]", "%", "0% [", "*"}
+                       Ui.Type(Form.TextBoxSearchItems, text)
+                       seen.Add(Listed())
+                   Next
+                   Ui.Raise(Form.TextBoxSearchCategory, "OnClick")
+                   Ui.Type(Form.TextBoxSearchCategory, "e*")
+                   seen.Add(Listed())
                End Sub)
-        Assert.Equal("O'Neil rope", listedItems)
+        Assert.Equal({"O'Neil rope", "Tape 50% [wide]", "Tape 50% [wide]", "Tape 50% [wide]", "Tape 50% [wide]", "", "Tape 50% [wide]"}, seen)
     End Sub
 
     <Fact>
