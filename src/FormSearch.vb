@@ -50,20 +50,25 @@ Public Class FormSearch
     End Sub
     Private Sub TextBoxItems_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchItems.TextChanged
         ' Each search box replaces the whole Filter, so only the box edited last narrows the list.
-        ' Brackets around [, ], * and % make the LIKE pattern match them as typed, and doubling single
-        ' quotes keeps a typed quote from ending the string literal in the filter expression.
         ' The pattern '%text%' matches anywhere in the value, so "bol" matches "Bolt".
-        Me.InventoryBindingSource.Filter = "Items like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchItems.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "Items like '%" & LikeText(TextBoxSearchItems.Text) & "%'"
     End Sub
     Private Sub TextBoxID_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchID.TextChanged
-        Me.InventoryBindingSource.Filter = "ID like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchID.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "ID like '%" & LikeText(TextBoxSearchID.Text) & "%'"
     End Sub
     Private Sub TextBoxKeyword_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.TextChanged
-        Me.InventoryBindingSource.Filter = "Keyword like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchKeyword.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "Keyword like '%" & LikeText(TextBoxSearchKeyword.Text) & "%'"
     End Sub
     Private Sub TextBoxCategory_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.TextChanged
-        Me.InventoryBindingSource.Filter = "Category like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBoxSearchCategory.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+        Me.InventoryBindingSource.Filter = "Category like '%" & LikeText(TextBoxSearchCategory.Text) & "%'"
     End Sub
+    ''' <summary>
+    ''' The typed text as it stands inside a LIKE string literal: brackets around [, ], * and % make
+    ''' them match as typed, and doubled single quotes keep a typed quote from ending the literal.
+    ''' </summary>
+    Private Function LikeText(typed As String) As String
+        Return Replace(System.Text.RegularExpressions.Regex.Replace(typed, "[\[\]*%]", "[$0]"), "'", "''")
+    End Function
     Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
         AboutBox.Show()
     End Sub
