@@ -11,7 +11,7 @@ Public Class FormSearch
         TextBoxSearchKeyword.Text = ""
         TextBoxSearchCategory.Text = ""
     End Sub
-    Private Sub TextBoxID_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchID.DoubleClick
+    Private Sub TextBoxSearchID_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchID.DoubleClick
         TextBoxSearchID.Text = ""
     End Sub
     Private Sub TextBoxSearchKeyword_Click(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.Click
@@ -19,7 +19,7 @@ Public Class FormSearch
         TextBoxSearchItems.Text = ""
         TextBoxSearchCategory.Text = ""
     End Sub
-    Private Sub TextBoxKeyword_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.DoubleClick
+    Private Sub TextBoxSearchKeyword_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.DoubleClick
         TextBoxSearchKeyword.Text = ""
     End Sub
     Private Sub TextBoxSearchCategory_Click(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.Click
@@ -27,7 +27,7 @@ Public Class FormSearch
         TextBoxSearchKeyword.Text = ""
         TextBoxSearchItems.Text = ""
     End Sub
-    Private Sub TextBoxCategory_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.DoubleClick
+    Private Sub TextBoxSearchCategory_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.DoubleClick
         TextBoxSearchCategory.Text = ""
     End Sub
     Private Sub TextBoxSearchItems_Click(sender As Object, e As EventArgs) Handles TextBoxSearchItems.Click
@@ -35,7 +35,7 @@ Public Class FormSearch
         TextBoxSearchKeyword.Text = ""
         TextBoxSearchCategory.Text = ""
     End Sub
-    Private Sub TextBoxItems_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchItems.DoubleClick
+    Private Sub TextBoxSearchItems_DoubleClick(sender As Object, e As EventArgs) Handles TextBoxSearchItems.DoubleClick
         TextBoxSearchItems.Text = ""
     End Sub
     Private Sub ButtonPrintForm_Click(sender As Object, e As EventArgs) Handles ButtonPrintForm.Click
@@ -48,18 +48,18 @@ Public Class FormSearch
         FormInventory.Show()
         Me.Close()
     End Sub
-    Private Sub TextBoxItems_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchItems.TextChanged
+    Private Sub TextBoxSearchItems_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchItems.TextChanged
         ' Each search box replaces the whole Filter, so only the box edited last narrows the list.
         ' The pattern '%text%' matches anywhere in the value, so "bol" matches "Bolt".
         Me.InventoryBindingSource.Filter = "Items like '%" & LikeText(TextBoxSearchItems.Text) & "%'"
     End Sub
-    Private Sub TextBoxID_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchID.TextChanged
+    Private Sub TextBoxSearchID_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchID.TextChanged
         Me.InventoryBindingSource.Filter = "ID like '%" & LikeText(TextBoxSearchID.Text) & "%'"
     End Sub
-    Private Sub TextBoxKeyword_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.TextChanged
+    Private Sub TextBoxSearchKeyword_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchKeyword.TextChanged
         Me.InventoryBindingSource.Filter = "Keyword like '%" & LikeText(TextBoxSearchKeyword.Text) & "%'"
     End Sub
-    Private Sub TextBoxCategory_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.TextChanged
+    Private Sub TextBoxSearchCategory_TextChanged(sender As Object, e As EventArgs) Handles TextBoxSearchCategory.TextChanged
         Me.InventoryBindingSource.Filter = "Category like '%" & LikeText(TextBoxSearchCategory.Text) & "%'"
     End Sub
     ''' <summary>
