@@ -82,7 +82,7 @@ Partial Class FormInventory
         Me.CompanyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CompanyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.LabelCompany = New System.Windows.Forms.Label()
-        Me.CompanyTableAdapter1 = New LorriVik.LorriVikDataSetTableAdapters.CompanyTableAdapter()
+        Me.CompanyTableAdapter = New LorriVik.LorriVikDataSetTableAdapters.CompanyTableAdapter()
         Me.TextBoxCompanyName = New System.Windows.Forms.TextBox()
         Me.ButtonOK = New System.Windows.Forms.Button()
         Me.ButtonPrintReport = New System.Windows.Forms.Button()
@@ -598,9 +598,9 @@ Partial Class FormInventory
         Me.LabelCompany.TabIndex = 37
         Me.LabelCompany.Text = "Company name"
         '
-        'CompanyTableAdapter1
+        'CompanyTableAdapter
         '
-        Me.CompanyTableAdapter1.ClearBeforeFill = True
+        Me.CompanyTableAdapter.ClearBeforeFill = True
         '
         'TextBoxCompanyName
         '
@@ -791,7 +791,7 @@ Partial Class FormInventory
     Friend WithEvents CompanyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CompanyBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents LabelCompany As System.Windows.Forms.Label
-    Friend WithEvents CompanyTableAdapter1 As LorriVik.LorriVikDataSetTableAdapters.CompanyTableAdapter
+    Friend WithEvents CompanyTableAdapter As LorriVik.LorriVikDataSetTableAdapters.CompanyTableAdapter
     Friend WithEvents TextBoxCompanyName As System.Windows.Forms.TextBox
     Friend WithEvents ButtonOK As System.Windows.Forms.Button
     Friend WithEvents ButtonPrintReport As System.Windows.Forms.Button

@@ -2,7 +2,7 @@ Public Class FormInventory
 
     Private Sub FormInventory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.InventoryTableAdapter.Fill(Me.LorriVikDataSet.Inventory)
-        Me.CompanyTableAdapter1.Fill(Me.LorriVikDataSet.Company)
+        Me.CompanyTableAdapter.Fill(Me.LorriVikDataSet.Company)
 
     End Sub
 
@@ -56,7 +56,7 @@ Public Class FormInventory
         TextBoxID.Text = Date.Now.ToString("yyyyMMddHHmmss")
     End Sub
 
-    Private Sub TextBox3Date_in_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxDate_in.DoubleClick
+    Private Sub TextBoxDate_in_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxDate_in.DoubleClick
         ' Today is converted to text in the current culture's date format.
         TextBoxDate_in.Text = Today
     End Sub
@@ -83,7 +83,7 @@ Public Class FormInventory
         ' otherwise write the old value.
         Me.Validate()
         Me.CompanyBindingSource.EndEdit()
-        Me.CompanyTableAdapter1.Update(Me.LorriVikDataSet.Company)
+        Me.CompanyTableAdapter.Update(Me.LorriVikDataSet.Company)
         Me.CompanyBindingSource.ResetBindings(False)
         TextBoxCompanyName.Visible = False
         ButtonOK.Visible = False
@@ -102,7 +102,7 @@ Public Class FormInventory
         FormReport.Show()
     End Sub
 
-    Private Sub TextBoxCamponyName_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxCompanyName.TextChanged
+    Private Sub TextBoxCompanyName_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxCompanyName.TextChanged
 
     End Sub
 
@@ -115,11 +115,11 @@ Public Class FormInventory
     End Sub
 
     Private Sub ButtonBackupData_Click(sender As System.Object, e As System.EventArgs) Handles ButtonBackupData.Click
-        Dim str = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         Dim Date_ = Date.Now.ToString("yyyyMMdd")
         ' The file name carries only the day, so every backup taken on the same day targets the
         ' same desktop file.
-        FileCopy(IO.Path.Combine(My.Application.Info.DirectoryPath, My.Settings.DataBaseFile), str & "\LorriVik" & Date_ & ".accdb")
+        FileCopy(IO.Path.Combine(My.Application.Info.DirectoryPath, My.Settings.DataBaseFile), desktop & "\LorriVik" & Date_ & ".accdb")
 
         MsgBox("Your inventory has been copied to desktop.")
     End Sub
