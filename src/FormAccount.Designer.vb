@@ -43,8 +43,8 @@ Partial Class FormAccount
         Me.ButtonEnd = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Label5 = New System.Windows.Forms.Label()
-        Me.Label6 = New System.Windows.Forms.Label()
+        Me.LabelAbout = New System.Windows.Forms.Label()
+        Me.LabelHelp = New System.Windows.Forms.Label()
         CType(Me.LorriVikDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridViewAccount, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AccountBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -223,27 +223,27 @@ Partial Class FormAccount
         Me.Label4.TabIndex = 17
         Me.Label4.Text = "Password"
         '
-        'Label5
+        'LabelAbout
         '
-        Me.Label5.AutoSize = True
-        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.ForeColor = System.Drawing.Color.OrangeRed
-        Me.Label5.Location = New System.Drawing.Point(386, 6)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(19, 25)
-        Me.Label5.TabIndex = 18
-        Me.Label5.Text = "!"
+        Me.LabelAbout.AutoSize = True
+        Me.LabelAbout.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAbout.ForeColor = System.Drawing.Color.OrangeRed
+        Me.LabelAbout.Location = New System.Drawing.Point(386, 6)
+        Me.LabelAbout.Name = "LabelAbout"
+        Me.LabelAbout.Size = New System.Drawing.Size(19, 25)
+        Me.LabelAbout.TabIndex = 18
+        Me.LabelAbout.Text = "!"
         '
-        'Label6
+        'LabelHelp
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.ForeColor = System.Drawing.Color.OrangeRed
-        Me.Label6.Location = New System.Drawing.Point(352, 6)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(25, 25)
-        Me.Label6.TabIndex = 19
-        Me.Label6.Text = "?"
+        Me.LabelHelp.AutoSize = True
+        Me.LabelHelp.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelHelp.ForeColor = System.Drawing.Color.OrangeRed
+        Me.LabelHelp.Location = New System.Drawing.Point(352, 6)
+        Me.LabelHelp.Name = "LabelHelp"
+        Me.LabelHelp.Size = New System.Drawing.Size(25, 25)
+        Me.LabelHelp.TabIndex = 19
+        Me.LabelHelp.Text = "?"
         '
         'FormAccount
         '
@@ -251,8 +251,8 @@ Partial Class FormAccount
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightGreen
         Me.ClientSize = New System.Drawing.Size(402, 166)
-        Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.LabelHelp)
+        Me.Controls.Add(Me.LabelAbout)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.ButtonEnd)
@@ -299,6 +299,6 @@ Partial Class FormAccount
     Friend WithEvents ButtonEnd As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents LabelAbout As System.Windows.Forms.Label
+    Friend WithEvents LabelHelp As System.Windows.Forms.Label
 End Class

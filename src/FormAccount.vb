@@ -95,11 +95,11 @@ Public Class FormAccount
         Me.TextBoxSignInPassword.Text = ""
     End Sub
 
-    Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
+    Private Sub LabelAbout_Click(sender As Object, e As EventArgs) Handles LabelAbout.Click
         AboutBox.Show()
     End Sub
 
-    Private Sub Label6_Click(sender As Object, e As EventArgs) Handles Label6.Click
+    Private Sub LabelHelp_Click(sender As Object, e As EventArgs) Handles LabelHelp.Click
         FormHelp.Show()
     End Sub
 

@@ -86,8 +86,8 @@ Partial Class FormInventory
         Me.TextBoxCompanyName = New System.Windows.Forms.TextBox()
         Me.ButtonOK = New System.Windows.Forms.Button()
         Me.ButtonPrintReport = New System.Windows.Forms.Button()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
+        Me.LabelHelp = New System.Windows.Forms.Label()
+        Me.LabelAbout = New System.Windows.Forms.Label()
         Me.ButtonBackupData = New System.Windows.Forms.Button()
         CType(Me.DataGridViewInventory, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InventoryBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -633,27 +633,27 @@ Partial Class FormInventory
         Me.ButtonPrintReport.Text = "Print Report"
         Me.ButtonPrintReport.UseVisualStyleBackColor = False
         '
-        'Label2
+        'LabelHelp
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.ForeColor = System.Drawing.Color.OrangeRed
-        Me.Label2.Location = New System.Drawing.Point(959, 7)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(25, 25)
-        Me.Label2.TabIndex = 42
-        Me.Label2.Text = "?"
+        Me.LabelHelp.AutoSize = True
+        Me.LabelHelp.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelHelp.ForeColor = System.Drawing.Color.OrangeRed
+        Me.LabelHelp.Location = New System.Drawing.Point(959, 7)
+        Me.LabelHelp.Name = "LabelHelp"
+        Me.LabelHelp.Size = New System.Drawing.Size(25, 25)
+        Me.LabelHelp.TabIndex = 42
+        Me.LabelHelp.Text = "?"
         '
-        'Label3
+        'LabelAbout
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.ForeColor = System.Drawing.Color.OrangeRed
-        Me.Label3.Location = New System.Drawing.Point(993, 7)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(19, 25)
-        Me.Label3.TabIndex = 41
-        Me.Label3.Text = "!"
+        Me.LabelAbout.AutoSize = True
+        Me.LabelAbout.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAbout.ForeColor = System.Drawing.Color.OrangeRed
+        Me.LabelAbout.Location = New System.Drawing.Point(993, 7)
+        Me.LabelAbout.Name = "LabelAbout"
+        Me.LabelAbout.Size = New System.Drawing.Size(19, 25)
+        Me.LabelAbout.TabIndex = 41
+        Me.LabelAbout.Text = "!"
         '
         'ButtonBackupData
         '
@@ -673,8 +673,8 @@ Partial Class FormInventory
         Me.BackColor = System.Drawing.Color.LightGreen
         Me.ClientSize = New System.Drawing.Size(1025, 603)
         Me.Controls.Add(Me.ButtonBackupData)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.LabelHelp)
+        Me.Controls.Add(Me.LabelAbout)
         Me.Controls.Add(Me.ButtonPrintReport)
         Me.Controls.Add(Me.ButtonOK)
         Me.Controls.Add(Me.TextBoxCompanyName)
@@ -795,8 +795,8 @@ Partial Class FormInventory
     Friend WithEvents TextBoxCompanyName As System.Windows.Forms.TextBox
     Friend WithEvents ButtonOK As System.Windows.Forms.Button
     Friend WithEvents ButtonPrintReport As System.Windows.Forms.Button
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelHelp As System.Windows.Forms.Label
+    Friend WithEvents LabelAbout As System.Windows.Forms.Label
     Friend WithEvents ButtonBackupData As System.Windows.Forms.Button
 
 End Class

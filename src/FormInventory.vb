@@ -106,11 +106,11 @@ Public Class FormInventory
 
     End Sub
 
-    Private Sub Label3_Click(sender As System.Object, e As System.EventArgs) Handles Label3.Click
+    Private Sub LabelAbout_Click(sender As System.Object, e As System.EventArgs) Handles LabelAbout.Click
         AboutBox.Show()
     End Sub
 
-    Private Sub Label2_Click(sender As System.Object, e As System.EventArgs) Handles Label2.Click
+    Private Sub LabelHelp_Click(sender As System.Object, e As System.EventArgs) Handles LabelHelp.Click
         FormHelp.Show()
     End Sub
 

@@ -91,8 +91,8 @@ Partial Class FormSearch
         Me.Label13 = New System.Windows.Forms.Label()
         Me.TextBoxItems = New System.Windows.Forms.TextBox()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.Label15 = New System.Windows.Forms.Label()
-        Me.Label16 = New System.Windows.Forms.Label()
+        Me.LabelHelp = New System.Windows.Forms.Label()
+        Me.LabelAbout = New System.Windows.Forms.Label()
         CType(Me.LorriVikDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridViewInventory, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InventoryBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -709,27 +709,27 @@ Partial Class FormSearch
         Me.Label14.TabIndex = 74
         Me.Label14.Text = "Item"
         '
-        'Label15
+        'LabelHelp
         '
-        Me.Label15.AutoSize = True
-        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.ForeColor = System.Drawing.Color.OrangeRed
-        Me.Label15.Location = New System.Drawing.Point(500, 34)
-        Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(25, 25)
-        Me.Label15.TabIndex = 83
-        Me.Label15.Text = "?"
+        Me.LabelHelp.AutoSize = True
+        Me.LabelHelp.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelHelp.ForeColor = System.Drawing.Color.OrangeRed
+        Me.LabelHelp.Location = New System.Drawing.Point(500, 34)
+        Me.LabelHelp.Name = "LabelHelp"
+        Me.LabelHelp.Size = New System.Drawing.Size(25, 25)
+        Me.LabelHelp.TabIndex = 83
+        Me.LabelHelp.Text = "?"
         '
-        'Label16
+        'LabelAbout
         '
-        Me.Label16.AutoSize = True
-        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label16.ForeColor = System.Drawing.Color.OrangeRed
-        Me.Label16.Location = New System.Drawing.Point(504, 7)
-        Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(19, 25)
-        Me.Label16.TabIndex = 82
-        Me.Label16.Text = "!"
+        Me.LabelAbout.AutoSize = True
+        Me.LabelAbout.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAbout.ForeColor = System.Drawing.Color.OrangeRed
+        Me.LabelAbout.Location = New System.Drawing.Point(504, 7)
+        Me.LabelAbout.Name = "LabelAbout"
+        Me.LabelAbout.Size = New System.Drawing.Size(19, 25)
+        Me.LabelAbout.TabIndex = 82
+        Me.LabelAbout.Text = "!"
         '
         'FormSearch
         '
@@ -737,8 +737,8 @@ Partial Class FormSearch
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightGreen
         Me.ClientSize = New System.Drawing.Size(534, 596)
-        Me.Controls.Add(Me.Label15)
-        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.LabelHelp)
+        Me.Controls.Add(Me.LabelAbout)
         Me.Controls.Add(Me.TextBoxID)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.TextBoxKeyword)
@@ -862,6 +862,6 @@ Partial Class FormSearch
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents TextBoxItems As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents LabelHelp As System.Windows.Forms.Label
+    Friend WithEvents LabelAbout As System.Windows.Forms.Label
 End Class

@@ -69,11 +69,11 @@ Public Class FormSearch
     Private Function LikeText(typed As String) As String
         Return Replace(System.Text.RegularExpressions.Regex.Replace(typed, "[\[\]*%]", "[$0]"), "'", "''")
     End Function
-    Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
+    Private Sub LabelAbout_Click(sender As Object, e As EventArgs) Handles LabelAbout.Click
         AboutBox.Show()
     End Sub
 
-    Private Sub Label15_Click(sender As Object, e As EventArgs) Handles Label15.Click
+    Private Sub LabelHelp_Click(sender As Object, e As EventArgs) Handles LabelHelp.Click
         FormHelp.Show()
     End Sub
 End Class

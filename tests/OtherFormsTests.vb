@@ -6,9 +6,9 @@ Public Class OtherFormsTests
     ' Each screen that has the "!" and "?" labels, with them.
     Private Shared Function Screens() As IEnumerable(Of Tuple(Of Form, Label, Label))
         Dim forms = LorriVik.My.MyProject.Forms
-        Return {Tuple.Create(Of Form, Label, Label)(forms.FormAccount, forms.FormAccount.Label5, forms.FormAccount.Label6),
-                Tuple.Create(Of Form, Label, Label)(forms.FormInventory, forms.FormInventory.Label3, forms.FormInventory.Label2),
-                Tuple.Create(Of Form, Label, Label)(forms.FormSearch, forms.FormSearch.Label16, forms.FormSearch.Label15)}
+        Return {Tuple.Create(Of Form, Label, Label)(forms.FormAccount, forms.FormAccount.LabelAbout, forms.FormAccount.LabelHelp),
+                Tuple.Create(Of Form, Label, Label)(forms.FormInventory, forms.FormInventory.LabelAbout, forms.FormInventory.LabelHelp),
+                Tuple.Create(Of Form, Label, Label)(forms.FormSearch, forms.FormSearch.LabelAbout, forms.FormSearch.LabelHelp)}
     End Function
 
     <Fact>
