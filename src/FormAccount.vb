@@ -29,10 +29,8 @@ Public Class FormAccount
 
             For i = 1 To count - 1
                 If Me.TextBoxUser_name.Text = text Then
-                    Dim Message As String
-                    Message = "User already exists."
                     Me.LorriVikDataSet.Account.RejectChanges()
-                    MsgBox(Message)
+                    MsgBox("User already exists.")
                     Exit Sub
                 End If
                 Me.AccountBindingSource.MoveNext()
@@ -89,8 +87,7 @@ Public Class FormAccount
             Me.AccountBindingSource.MoveNext()
         Next
         Me.AccountBindingSource.MoveFirst()
-        Dim Message As String = "User not found or password not match!"
-        MsgBox(Message)
+        MsgBox("User not found or password not match!")
         Me.TextBoxSignInUser_name.Text = ""
         Me.TextBoxSignInPassword.Text = ""
     End Sub
